@@ -9,7 +9,7 @@ Partial Public Class frmPocketUAELauncher
         ' does not stop the rest of the form filling. Only the two checks below end the program.
         On Error Resume Next ' BAD IDEA FOR PRODUCTION CODE, OK FOR HACKED TOGETHER APP
 
-        path = IO.Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly.GetName().CodeBase)
+        path = IO.Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly.Location)
         If Not (File.Exists(path & "\uae.exe")) Then
             MsgBox("ERROR: 'UAE.exe' could not be found.  Please make sure you are running this program from the same directory where you have the emulator installed.", MsgBoxStyle.Critical)
             Application.Exit()
@@ -222,9 +222,8 @@ Partial Public Class frmPocketUAELauncher
 
     Public Function fFixString(ByVal StringIn As String)
         On Error GoTo ErrHand
-        ' This drops the last character. An empty string gives a length of -1, which raises an
-        ' error and goes to the message below, and the function then returns Nothing.
-        Return Mid(StringIn, 1, Len(StringIn) - 1)
+        ' The text is returned whole, so each line of .uaerc names the chosen file or folder.
+        Return StringIn
 ErrHand:
         MsgBox("Error during 'fFixString' with data of '" & StringIn & "'")
     End Function

@@ -120,10 +120,9 @@ Partial Public Class frmPocketUAELauncher
         End If
         ' // Hard Directory
         If cboHardDirectory.SelectedIndex > 0 Then
-            ' The volume name is "HDD_" plus the entry minus its last character, so a 5-character
-            ' entry gives a 4-character name after "HDD_". The full entry is still used as the
-            ' path after the colon.
-            fileCreateConfig = fileCreateConfig & "filesystem=rw," & "HDD_" & Mid(cboHardDirectory.Text, 1, Len(cboHardDirectory.Text) - 1) & ":" & fFixString(cboHardDirectory.Text) & vbCrLf
+            ' The volume name is "HDD_" plus the whole entry, and the same entry is the path after
+            ' the colon, as fLoadConfig reads them.
+            fileCreateConfig = fileCreateConfig & "filesystem=rw," & "HDD_" & cboHardDirectory.Text & ":" & fFixString(cboHardDirectory.Text) & vbCrLf
         End If
 
         ' // Disk Drives
@@ -293,7 +292,7 @@ Partial Public Class frmPocketUAELauncher
                 ' The start index skips the length of path plus the 9 characters of "\configs\".
                 ' The list therefore shows the bare file name with its ".uaerc" extension. Delete
                 ' and load rely on that extension being present.
-                aryConfigs.Add(myFile.ToString.Substring(Len(path) + 9, Len(myFile) - Len(path) - 8))
+                aryConfigs.Add(myFile.ToString.Substring(Len(path) + 9, Len(myFile) - Len(path) - 9))
             End If
         Next
 

@@ -15,8 +15,8 @@ Partial Public Class frmPocketUAELauncher
     ''' Integer so callers can pass 0 for each. A nonzero return means the process was created. Zero
     ''' means it failed.
     ''' </summary>
-    Public Declare Function CreateProcess Lib "coredll.dll" (ByRef imageName As _
-    String, ByRef cmdLine As String, ByVal lpProcessAttributes As Integer, ByVal _
+    Public Declare Function CreateProcess Lib "coredll.dll" (ByVal imageName As _
+    String, ByVal cmdLine As String, ByVal lpProcessAttributes As Integer, ByVal _
     lpThreadAttributes As Integer, ByVal boolInheritHandles As Integer, ByVal _
     dwCreationFlags As Integer, ByVal lpEnvironment As Integer, ByVal _
     lpszCurrentDir As Integer, ByVal si As Integer, ByVal pi As Integer) As Integer
