@@ -277,8 +277,9 @@ ErrHand:
             ' The key is the text before the last "=", lowercased. The value starts just after
             ' that "=": Mid is 1-based and LastIndexOf is 0-based, hence the +2. For "ntsc=true",
             ' the "=" is at index 4, the key is "ntsc" and the value is "true". A value containing
-            ' "=" is split at its last one.
-            strKey = Mid(strLineIn, 1, strLineIn.ToString.LastIndexOf("=")).ToLower
+            ' "=" is split at its last one. A line without "=" has an empty key, so it is not
+            ' read as the setting before it.
+            strKey = Mid(strLineIn, 1, Math.Max(0, strLineIn.ToString.LastIndexOf("="))).ToLower
             strValue = Mid(strLineIn, strLineIn.ToString.LastIndexOf("=") + 2, Len(strLineIn) - Len(strKey))
 
             Select Case strKey
