@@ -310,9 +310,9 @@ Partial Public Class frmPocketUAELauncher
     End Function
 
     ''' <summary>
-    ''' txtFileName is relative to path. booAppend = False deletes the file first.
+    ''' strFileName is relative to path. booAppend = False deletes the file first.
     ''' </summary>
-    Public Function fWrite(ByVal txtFileName As String, ByVal txtData As Object, ByVal booAppend As Boolean)
+    Public Function fWrite(ByVal strFileName As String, ByVal txtData As Object, ByVal booAppend As Boolean)
 
         ' Any failure below is shown in a message box and not raised. The caller carries on, so
         ' btnSave_Click still refreshes the list and re-enables Save after a failed write.
@@ -324,11 +324,11 @@ Partial Public Class frmPocketUAELauncher
         If booAppend = False Then
             ' File.Delete does not fail when the file is absent. CreateText replaces any existing
             ' file anyway.
-            IO.File.Delete(path + "\" + txtFileName)
+            IO.File.Delete(path + "\" + strFileName)
         End If
 
         'Creates the file....
-        myStreamWriterNow = IO.File.CreateText(path + "\" + txtFileName)
+        myStreamWriterNow = IO.File.CreateText(path + "\" + strFileName)
 
         'Output....
         myStreamWriterNow.WriteLine(txtData.ToString)

@@ -184,11 +184,11 @@ Partial Public Class frmPocketUAELauncher
         Me.lblMaximumBuffer.Text = "Max Sound Buffer: (" & fToBinary(Me.trkMaximumBuffer.Value) * 2048 & " bytes)"
     End Sub
 
-    Private Sub btnQuit_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnQuit.Click
+    Private Sub btnQuit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnQuit.Click
         Application.Exit()
     End Sub
 
-    Private Sub btnStart_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnStart.Click
+    Private Sub btnStart_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnStart.Click
 
         'Setup our configuration file and run
 

@@ -28,10 +28,10 @@ Partial Public Class frmPocketUAELauncher
     End Sub
 
     Private Sub btnHelpKickstartKEY_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnHelpKickstartKEY.Click
-        Dim mss As Object = "If your emulation requires a .KEY file to accompany it, select it from this list." & _
+        Dim strHelp As Object = "If your emulation requires a .KEY file to accompany it, select it from this list." & _
             "  Files of these types with the extension of '.KEY' need to be placed within the folder named 'Keys'."
 
-        MsgBox(mss, MsgBoxStyle.Information, "Kickstart ROM KEY File")
+        MsgBox(strHelp, MsgBoxStyle.Information, "Kickstart ROM KEY File")
     End Sub
 
     Private Sub frmPocketUAELauncher_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.GotFocus
