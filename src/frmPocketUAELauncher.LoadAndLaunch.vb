@@ -30,7 +30,7 @@ Partial Public Class frmPocketUAELauncher
             ' The extension test uses only the last three characters, uppercased. The cut removes
             ' path & "\disks\" (7 characters). For path "C:\UAE" (6) and "C:\UAE\disks\game.adf"
             ' (21), it starts at 13 and takes 8, giving "game.adf".
-            If (itmX.ToString().ToUpper.Substring(Len(itmX) - 3, 3) = "ADF") Then sortFloppy.Add(itmX.ToString().Substring(Len(path) + 7, Len(itmX) - Len(path) - 7))
+            If (itmX.ToUpper.Substring(Len(itmX) - 3, 3) = "ADF") Then sortFloppy.Add(itmX.Substring(Len(path) + 7, Len(itmX) - Len(path) - 7))
         Next
 
         sortFloppy.Sort()
@@ -65,7 +65,7 @@ Partial Public Class frmPocketUAELauncher
         For Each itmX In Directory.GetFiles(path & "\roms")
             ' Here "\roms\" is 6 characters, and the stored names are uppercased, unlike the other
             ' lists.
-            If (itmX.ToString().ToUpper.Substring(Len(itmX) - 3, 3) = "ROM") Then sortKickstart.Add(itmX.ToString().ToUpper.Substring(Len(path) + 6, Len(itmX) - Len(path) - 6))
+            If (itmX.ToUpper.Substring(Len(itmX) - 3, 3) = "ROM") Then sortKickstart.Add(itmX.ToUpper.Substring(Len(path) + 6, Len(itmX) - Len(path) - 6))
         Next
 
         ' After this message, loading still continues.
@@ -81,7 +81,7 @@ Partial Public Class frmPocketUAELauncher
             sortKickKEY.Add("")
             For Each itmX In Directory.GetFiles(path & "\keys")
                 ' Here "\keys\" is 6 characters.
-                If (itmX.ToString().ToUpper.Substring(Len(itmX) - 3, 3) = "KEY") Then sortKickKEY.Add(itmX.ToString().Substring(Len(path) + 6, Len(itmX) - Len(path) - 6))
+                If (itmX.ToUpper.Substring(Len(itmX) - 3, 3) = "KEY") Then sortKickKEY.Add(itmX.Substring(Len(path) + 6, Len(itmX) - Len(path) - 6))
             Next
             sortKickKEY.Sort()
             Me.cboKickstartKEY.DataSource = sortKickKEY
@@ -93,7 +93,7 @@ Partial Public Class frmPocketUAELauncher
         sortHDFiles.Add("")
         For Each itmX In Directory.GetFiles(path & "\hdd")
             ' Here "\hdd\" is 5 characters.
-            If (itmX.ToString().ToUpper.Substring(Len(itmX) - 3, 3) = "HDF") Then sortHDFiles.Add(itmX.ToString().Substring(Len(path) + 5, Len(itmX) - Len(path) - 5))
+            If (itmX.ToUpper.Substring(Len(itmX) - 3, 3) = "HDF") Then sortHDFiles.Add(itmX.Substring(Len(path) + 5, Len(itmX) - Len(path) - 5))
         Next
 
         sortHDFiles.Sort()
@@ -107,7 +107,7 @@ Partial Public Class frmPocketUAELauncher
         For Each itmX In Directory.GetDirectories(path)
             Dim strDir As Object
             ' Only the path and one backslash are cut, leaving the bare folder name.
-            strDir = itmX.ToString.Trim().Substring(Len(path) + 1, Len(itmX) - Len(path) - 1)
+            strDir = itmX.Trim().Substring(Len(path) + 1, Len(itmX) - Len(path) - 1)
             sortDirectories.Add(strDir)
         Next
         sortDirectories.Sort()
@@ -262,7 +262,6 @@ ErrHand:
         ' The name is appended directly to the folder path, so callers pass it with a leading
         ' backslash, as the form load does with "\.uaerc".
         Dim objReader As System.IO.StreamReader = System.IO.File.OpenText(path & sFilename)
-        Dim objFile As File
         Dim strLineIn As String = "start"
         Dim strKey As String
         Dim strValue As String
@@ -279,8 +278,8 @@ ErrHand:
             ' the "=" is at index 4, the key is "ntsc" and the value is "true". A value containing
             ' "=" is split at its last one. A line without "=" has an empty key, so it is not
             ' read as the setting before it.
-            strKey = Mid(strLineIn, 1, Math.Max(0, strLineIn.ToString.LastIndexOf("="))).ToLower
-            strValue = Mid(strLineIn, strLineIn.ToString.LastIndexOf("=") + 2, Len(strLineIn) - Len(strKey))
+            strKey = Mid(strLineIn, 1, Math.Max(0, strLineIn.LastIndexOf("="))).ToLower
+            strValue = Mid(strLineIn, strLineIn.LastIndexOf("=") + 2, Len(strLineIn) - Len(strKey))
 
             Select Case strKey
                 Case "cpu_type"
@@ -387,7 +386,7 @@ ErrHand:
                 Case "hardfile"
                     Me.cboHardFile.Text = Mid(strValue, 19, Len(strValue) - 18)
                 Case "filesystem"
-                    Me.cboHardDirectory.Text = Mid(strValue, 8, Len(strValue) - strValue.ToString.LastIndexOf(":") - 1)
+                    Me.cboHardDirectory.Text = Mid(strValue, 8, Len(strValue) - strValue.LastIndexOf(":") - 1)
                 Case "gfx_width"
                     ' Any width other than 320 selects the second entry.
                     If strValue = "320" Then
@@ -432,7 +431,6 @@ ErrHand:
         End While
 
         objReader.Close()
-        objFile = Nothing
         objReader = Nothing
         strLineIn = Nothing
         strKey = Nothing
